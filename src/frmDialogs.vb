@@ -1,9 +1,3 @@
-Option Strict On
-Option Explicit On
-Imports System
-Imports Microsoft.VisualBasic
-Imports System.Windows.Forms
-
 Friend Class frmDialogs
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' knj.ini next to the exe, read and written through the program's own INI functions.
 Public Class INI_writeTests
 

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' The password prompt's rules: only the right entry (which no test uses) writes knj.ini and sets Run_SW to 0.
 Public Class frmDialogsTests
 
