@@ -190,7 +190,7 @@ Public Class Theme
         TimerTheme.Enabled = False
         PictureBox0.Image = PictureBox42.Image
     End Sub
-    Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         If m_MaxButton = False Then Exit Sub
         'タイマー処理　一時停止
         TimerTheme.Enabled = False
