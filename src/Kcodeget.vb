@@ -69,6 +69,7 @@ Friend Class Kcodeget
         ' Read may return fewer bytes than asked, so the stream covers only what was read.
         Dim readSize As Integer = st.Read(buf, 0, CInt(st.Length))
         Dim ms As New MemoryStream(buf, 0, readSize)
+        st.Close()
         Return ms
     End Function
     '----------------
@@ -86,7 +87,7 @@ Friend Class Kcodeget
         leng = CInt(ms.Length)
         ' EXEをライブラリから切り出してシェルを実行
         Dim bufH() As Byte
-        ReDim bufH(CInt(ms.Length))
+        ReDim bufH(CInt(ms.Length) - 1)
         Dim red As Integer
         ' The file name is relative, so it lands in the current directory and replaces any file
         ' there.
@@ -99,9 +100,9 @@ Friend Class Kcodeget
             leng = leng - red
 
         Loop
-        Dim hFile1 As New FileStream(fileName, FileMode.Create)
-        hFile1.Write(bufH, 0, bufH.Length)
-        hFile1.Close()
+        Using hFile1 As New FileStream(fileName, FileMode.Create)
+            hFile1.Write(bufH, 0, bufH.Length)
+        End Using
 
 
         Dim process1 As New Process()
@@ -112,6 +113,7 @@ Friend Class Kcodeget
 
         ' This blocks the form until the helper exits, and only then can the file be deleted.
         process1.WaitForExit()
+        process1.Dispose()
         'ファイル削除を行う
         Kill(fileName)
         Cursor.Current = Cursors.Default
@@ -164,18 +166,18 @@ Friend Class Kcodeget
             Dim HI As Integer
             Dim LO As Integer
             ' A one-byte character gives a code of two digits or fewer, so LO is read from an
-            ' empty string.
+            ' empty string. It has no JIS or kuten code, and those two columns are left blank.
             HI = CInt(Val("&H" & Mid(code, 1, 2)))
             LO = CInt(Val("&H" & Mid(code, 3, 2)))
             'シフトJIS->JISコード変換
             SJis2Jis(HI, LO)
             ' For a valid double-byte character both JIS bytes lie in &H21-&H7E, so each is two
             ' hex digits and CVT_KUTEN can split the string in halves.
-            DataGrid(i - 1, 3) = Hex(HI) & Hex(LO)
+            DataGrid(i - 1, 3) = IIf(Len(code) > 2, Hex(HI) & Hex(LO), "")
             Dim KUTEN As String
             KUTEN = ""
             CVT_KUTEN(Hex(HI) & Hex(LO), KUTEN)
-            DataGrid(i - 1, 4) = KUTEN
+            DataGrid(i - 1, 4) = IIf(Len(code) > 2, KUTEN, "")
 
         Next
 
@@ -296,6 +298,8 @@ Friend Class Kcodeget
              ByVal lParam As Integer) As Integer
 
     Private Sub Theme_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Theme.MouseMove
+        ' Only a move with the left button held drags the form.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ReleaseCapture()
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. Sent after releasing capture, it lets the
         ' borderless form be dragged by Theme.

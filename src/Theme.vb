@@ -143,10 +143,11 @@ Public Class Theme
         CombineRgn(tRgn, tRgn, bRgn, 2) : DeleteObject(bRgn)
         bRgn = CreateRectRgn(11, maxY - 1, maxX - 4, maxY)
         CombineRgn(tRgn, tRgn, bRgn, 2) : DeleteObject(bRgn)
-        SetWindowRgn(CInt(Me.Handle.ToInt32), tRgn, True)
+        ' After a successful SetWindowRgn the window owns the region, so only a failed call leaves
+        ' it to be deleted here.
+        If SetWindowRgn(CInt(Me.Handle.ToInt32), tRgn, True) = 0 Then DeleteObject(tRgn)
         'タイマー処理 使用可能
         TimerTheme.Enabled = True
-        DeleteObject(tRgn)
     End Sub
 
     ''' <summary>
@@ -266,8 +267,12 @@ Public Class Theme
         Me.FindForm.WindowState = FormWindowState.Minimized
     End Sub
 
+    ''' <summary>
+    ''' The MouseUp handlers call this after enabling the timer, so the images are updated at once
+    ''' instead of waiting for the next tick.
+    ''' </summary>
     Public Sub Timeout()
-        TimerTheme.Enabled = False
+        TimerTheme_Tick(TimerTheme, EventArgs.Empty)
     End Sub
     ''' <summary>
     ''' This polls the cursor instead of using mouse events. WindowFromPoint must return the

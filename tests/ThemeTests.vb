@@ -39,6 +39,9 @@ Public Class ThemeTests
     Public Sub MinimizeAndClose()
         Click(Form.Theme.PictureBox3)
         Assert.Equal(FormWindowState.Minimized, Form.WindowState)
+        ' Releasing the button starts the hover timer again and replaces the pressed image.
+        Assert.True(Form.Theme.TimerTheme.Enabled)
+        Assert.Same(Form.Theme.PictureBox71.Image, Form.Theme.PictureBox3.Image)
         Click(Form.Theme.PictureBox0)
         Assert.True(Form.IsDisposed)
     End Sub
