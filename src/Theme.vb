@@ -145,7 +145,7 @@ Public Class Theme
         CombineRgn(tRgn, tRgn, bRgn, 2) : DeleteObject(bRgn)
         ' After a successful SetWindowRgn the window owns the region, so only a failed call leaves
         ' it to be deleted here.
-        If SetWindowRgn(CInt(Me.Handle.ToInt32), tRgn, True) = 0 Then DeleteObject(tRgn)
+        If SetWindowRgn(Me.Handle.ToInt32, tRgn, True) = 0 Then DeleteObject(tRgn)
         'タイマー処理 使用可能
         TimerTheme.Enabled = True
     End Sub
