@@ -77,8 +77,6 @@ Friend Class Kcodeget
     '----------------
     Private Sub List_cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_cmd.Click
         Cursor.Current = Cursors.WaitCursor
-        ' アセンブリを取得する
-        Dim assembly As System.Reflection.Assembly = Me.GetType().Assembly
         Dim ms As Stream = LoadResource(Me.GetType().Namespace & ".Kcode_NET2017.EXE")
         Dim fileName As String = "Pelneto.exe"
         Dim pos As Integer
