@@ -86,16 +86,16 @@ Friend Class Kcodeget
         ' EXEをライブラリから切り出してシェルを実行
         Dim bufH() As Byte
         ReDim bufH(CInt(ms.Length) - 1)
-        Dim red As Integer
+        Dim readSize As Integer
         ' The file name is relative, so it lands in the current directory and replaces any file
         ' there.
         If Dir(fileName) <> "" Then Kill(fileName)
         Do While (leng + 1) > 0
-            red = ms.Read(bufH, pos, leng)
+            readSize = ms.Read(bufH, pos, leng)
 
-            If red = 0 Then Exit Do
-            pos = pos + red
-            leng = leng - red
+            If readSize = 0 Then Exit Do
+            pos = pos + readSize
+            leng = leng - readSize
 
         Loop
         Using hFile1 As New FileStream(fileName, FileMode.Create)
