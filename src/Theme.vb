@@ -76,10 +76,10 @@ Public Class Theme
     ''' The size comes from the form passed in, but the region is applied to this control's own
     ''' handle. This also starts the timer that drives the hover images.
     ''' </summary>
-    Public Sub SethWndRgn(ByRef hWnd As Form)
+    Public Sub SethWndRgn(ByRef parentForm As Form)
         Dim maxX, maxY As Integer
-        maxX = hWnd.Width
-        maxY = hWnd.Height
+        maxX = parentForm.Width
+        maxY = parentForm.Height
 
         Dim j As Integer
         Dim tRgn As Integer
